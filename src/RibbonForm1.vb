@@ -105,7 +105,7 @@ Public Class RibbonForm1
                         Me.WindowState = FormWindowState.Normal : sProgress = "Maximize = WindowState - Set"
                         Me.Top = 0 : sProgress = "Maximize = Top - Set"
                         Me.Left = 0 : sProgress = "Maximize = Left - Set"
-                        If Me.Parent IsNot Nothing Then
+                        If Me.Owner IsNot Nothing Then
                             ' Leaves a 20 pixel margin, e.g. an owner 1000 wide gives a width of
                             ' 980.
                             Me.Width = Me.Owner.Width - 20 : sProgress = "Maximize = Width - Set"
