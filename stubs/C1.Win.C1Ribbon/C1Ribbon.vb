@@ -42,9 +42,7 @@ Namespace Global.C1.Win.C1Ribbon
                 Dim groups As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 For Each group As RibbonGroup In tab.Groups
                     Dim items As New ToolStrip With {.Dock = DockStyle.None, .GripStyle = ToolStripGripStyle.Hidden, .Location = New Point(3, 20)}
-                    For Each item As RibbonItem In group.Items
-                        items.Items.Add(item.CreateToolStripItem())
-                    Next
+                    RibbonItem.AddTo(items.Items, group.Items)
                     Dim box As New GroupBox With {.Text = group.Text, .AutoSize = True, .MinimumSize = New Size(TextRenderer.MeasureText(group.Text, Font).Width + 16, 0)}
                     box.Controls.Add(items)
                     groups.Controls.Add(box)
@@ -54,13 +52,9 @@ Namespace Global.C1.Win.C1Ribbon
                 tabControl.TabPages.Add(page)
             Next
             Dim qat As New ToolStrip With {.Dock = If(QatHolder.BelowRibbon, DockStyle.Bottom, DockStyle.Top)}
-            For Each item As RibbonItem In QatHolder.ItemLinks
-                qat.Items.Add(item.CreateToolStripItem())
-            Next
+            RibbonItem.AddTo(qat.Items, QatHolder.ItemLinks)
             Dim menu As New ToolStripDropDownButton("Menu")
-            For Each item As RibbonItem In ApplicationMenuHolder.LeftPaneItems.Concat({New RibbonSeparator}).Concat(ApplicationMenuHolder.RightPaneItems)
-                menu.DropDownItems.Add(item.CreateToolStripItem())
-            Next
+            RibbonItem.AddTo(menu.DropDownItems, ApplicationMenuHolder.LeftPaneItems.Concat({New RibbonSeparator}).Concat(ApplicationMenuHolder.RightPaneItems))
             Dim menuStrip As New ToolStrip
             menuStrip.Items.Add(menu)
             Controls.AddRange({tabControl, qat, menuStrip})
@@ -80,12 +74,15 @@ Namespace Global.C1.Win.C1Ribbon
             Return New ToolStripButton(Text)
         End Function
 
-        Friend Function CreateToolStripItem() As ToolStripItem
-            Dim item As ToolStripItem = CreateItem()
-            item.Enabled = Enabled
-            item.Available = Visible
-            Return item
-        End Function
+        ''' <summary> Adds each item, as it shows, to a tool strip's or drop-down's items. </summary>
+        Friend Shared Sub AddTo(target As ToolStripItemCollection, items As IEnumerable(Of RibbonItem))
+            For Each ribbonItem As RibbonItem In items
+                Dim item As ToolStripItem = ribbonItem.CreateItem()
+                item.Enabled = ribbonItem.Enabled
+                item.Available = ribbonItem.Visible
+                target.Add(item)
+            Next
+        End Sub
     End Class
 
     Public Class RibbonButton
@@ -102,9 +99,7 @@ Namespace Global.C1.Win.C1Ribbon
 
         Protected Overrides Function CreateItem() As ToolStripItem
             Dim menu As New ToolStripDropDownButton(Text)
-            For Each item As RibbonItem In Items
-                menu.DropDownItems.Add(item.CreateToolStripItem())
-            Next
+            AddTo(menu.DropDownItems, Items)
             Return menu
         End Function
     End Class

@@ -3,6 +3,9 @@
 
 Public Class Form2Tests
 
+    ''' <summary> Raises a form's DoubleClick as a double-click on it does. </summary>
+    Private Shared ReadOnly doubleClick As MethodInfo = GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+
     <Fact>
     Public Sub StartMakesForm2TheMainFormWithItsRibbon()
         Dim app As New Global.ExceptionDemo.My.MyApplication()
@@ -24,7 +27,6 @@ Public Class Form2Tests
     <Fact>
     Public Sub EachDoubleClickOpensAnOwnedRibbonForm1()
         Using main As New Form2()
-            Dim doubleClick As MethodInfo = GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
             doubleClick.Invoke(main, {EventArgs.Empty})
             doubleClick.Invoke(main, {EventArgs.Empty})
             Assert.Equal(2, main.OwnedForms.Length)
@@ -48,7 +50,7 @@ Public Class Form2Tests
                     Sub()
                         timer.Dispose()
                         Dim main As Form2 = Application.OpenForms.OfType(Of Form2)().Single()
-                        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, {EventArgs.Empty})
+                        doubleClick.Invoke(main, {EventArgs.Empty})
                         main.Close()
                     End Sub
             End Sub
