@@ -133,14 +133,18 @@ Public Class RibbonForm1
                         ' 110.
                         iTop = iTop + 50 * Me.GetMinLocation
 
-                        Do While iTop > Me.Height - 100
-                            iTop = iTop - Me.Height - 100
-                            iLeft = CInt(iLeft + Me.Owner.Width / 3)
+                        ' Past the window's height less 100, wraps into the next column, one collapsed
+                        ' width to the right. A window under 110 pixels tall has no room below Top 10.
+                        Do While iTop > Me.Height - 100 And Me.Height >= 110
+                            iTop = iTop - (Me.Height - 100)
+                            iLeft = CInt(iLeft + If(Me.Owner Is Nothing, Me.Width, Me.Owner.Width / 3))
                         Loop
                         sProgress = "Minimize = Calculate New Location"
                         Me.Height = 1 : sProgress = "Minimize = Height - Set"
-                        ' A third of the owner's width, e.g. 900 gives 300.
-                        Me.Width = CInt(Me.Owner.Width / 3) : sProgress = "Minimize = Width - Set"
+                        If Me.Owner IsNot Nothing Then
+                            ' A third of the owner's width, e.g. 900 gives 300.
+                            Me.Width = CInt(Me.Owner.Width / 3) : sProgress = "Minimize = Width - Set"
+                        End If
                         Me.Top = iTop : sProgress = "Minimize = Top - Set"
                         Me.Left = iLeft : sProgress = "Minimize = Left - Set"
                         Me.bMinimized = True : sProgress = "Minimize = bMinimized - Set"

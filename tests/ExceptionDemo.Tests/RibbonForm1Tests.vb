@@ -7,10 +7,21 @@ Public Class RibbonForm1Tests
 
     Private ReadOnly owner As New Form2 With {.Size = New Size(900, 700)}
     Private ReadOnly child As New RibbonForm1 With {.MAsterForm = owner, .Owner = owner, .Bounds = New Rectangle(50, 60, 300, 200)}
+    ''' <summary> Captions of the message boxes that an error showed, each closed once seen. </summary>
+    Private ReadOnly messageBoxes As New List(Of String)
 
-    Private Sub ChangeTo(state As FormWindowState)
-        child.WindowState = state
-        child.Size += New Size(0, 1)
+    Private Sub ChangeTo(state As FormWindowState, Optional form As RibbonForm1 = Nothing)
+        form = If(form, child)
+        Using closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            messageBoxes.Add(box.Text) : box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            form.WindowState = state
+            form.Size += New Size(0, 1)
+        End Using
     End Sub
 
     <Fact>
@@ -31,6 +42,29 @@ Public Class RibbonForm1Tests
         Assert.True(child.Height < 200)
         Assert.False(child.MinimizeBox)
         Assert.Equal({50, 60, 300, 200}, {child.iOrigX, child.iOrigY, child.iOrigWidth, child.iOrigHeight})
+
+        ' A window too short to hold a column below Top 10 stays in the first one.
+        Using shortChild As New RibbonForm1 With {.Owner = owner, .Bounds = New Rectangle(50, 60, 300, 80)}
+            ChangeTo(FormWindowState.Minimized, shortChild)
+            Assert.Equal(New Point(10, 10), shortChild.Location)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MdiChildrenWithNoOwnerStackInColumnsOfTheirHeightLess100()
+        Using parent As New Form With {.IsMdiContainer = True, .Size = New Size(900, 700)}
+            Dim children = Enumerable.Range(0, 4).Select(Function(i) New RibbonForm1 With {.MdiParent = parent, .Bounds = New Rectangle(50, 60, 300, 199)}).ToArray()
+            For i = 0 To 2
+                ChangeTo(FormWindowState.Minimized, children(i))
+            Next
+            ChangeTo(FormWindowState.Maximized, children(3))
+
+            Assert.Empty(messageBoxes)
+            Assert.Equal({New Point(10, 10), New Point(10, 60), New Point(310, 10)}, children.Take(3).Select(Function(c) c.Location))
+            Assert.Equal(300, children(2).Width)
+            Assert.True(children(3).bMaximized)
+            Assert.Equal(New Point(0, 0), children(3).Location)
+        End Using
     End Sub
 
     <Fact>
