@@ -72,7 +72,7 @@ Public Class RibbonForm1
     ''' <summary>
     ''' Modal forms are never repositioned here.
     ''' </summary>
-    Private Sub frmEditBase_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+    Private Sub RibbonForm1_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         If Not bRestoring Then
 
             Dim sWindowState As String
