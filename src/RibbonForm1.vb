@@ -19,7 +19,7 @@ Public Class RibbonForm1
     Public iOrigX As Integer
     Public iOrigY As Integer
     Private bMinimized As Boolean = False
-    Public MAsterForm As Form
+    Public MasterForm As Form
 
     ''' <summary>
     ''' Acts only after a maximize or minimize was handled, and never while a restore is already

@@ -32,7 +32,7 @@ Public Class Form2Tests
             Assert.Equal(2, main.OwnedForms.Length)
             For Each opened As RibbonForm1 In main.OwnedForms
                 Assert.Same(main, opened.Owner)
-                Assert.Same(main, opened.MAsterForm)
+                Assert.Same(main, opened.MasterForm)
                 opened.Dispose()
             Next
         End Using

@@ -6,7 +6,7 @@ Public Class RibbonForm1Tests
     Implements IDisposable
 
     Private ReadOnly owner As New Form2 With {.Size = New Size(900, 700)}
-    Private ReadOnly child As New RibbonForm1 With {.MAsterForm = owner, .Owner = owner, .Bounds = New Rectangle(50, 60, 300, 200)}
+    Private ReadOnly child As New RibbonForm1 With {.MasterForm = owner, .Owner = owner, .Bounds = New Rectangle(50, 60, 300, 200)}
     ''' <summary> Captions of the message boxes that an error showed, each closed once seen. </summary>
     Private ReadOnly messageBoxes As New List(Of String)
 
