@@ -76,14 +76,6 @@ Public Class RibbonForm1
         If Not bRestoring Then
 
             Dim sWindowState As String
-            If Me.Name = "" Then
-                If Me.IsDisposed Then
-                    Try
-                    Catch ex As Exception
-                    End Try
-                Else
-                End If
-            End If
 
             If Not Me.Modal Then
                 ' Turned off again at the end of the minimize branch, so each size change
